@@ -1,6 +1,18 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents ConfigB As System.Windows.Forms.Button
     Friend WithEvents InitPCB As System.Windows.Forms.Button
     Friend WithEvents _Picture6_4 As System.Windows.Forms.PictureBox
@@ -79,5 +91,48 @@ Partial Class frmMain
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents Resistance2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents chkUseControlTransfersOnly As System.Windows.Forms.CheckBox
+    Friend WithEvents _Picture2_1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Frame1 As System.Windows.Forms.Panel
+    Friend WithEvents Frame5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Frame6 As System.Windows.Forms.GroupBox
+    Friend WithEvents USBOK As System.Windows.Forms.PictureBox
+    Friend WithEvents List1 As System.Windows.Forms.ListBox
+    Friend WithEvents Track As System.Windows.Forms.CheckBox
+    Friend WithEvents MODPwrLevel As System.Windows.Forms.ComboBox
+    Friend WithEvents APCPwrLevel As System.Windows.Forms.ComboBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents GUIComp As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Add2Byte As System.Windows.Forms.TextBox
+    Friend WithEvents Data2ByteH As System.Windows.Forms.TextBox
+    Friend WithEvents Data2ByteL As System.Windows.Forms.TextBox
+    Friend WithEvents cmdRdByte3 As System.Windows.Forms.Button
+    Friend WithEvents cmdWrByte3 As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents HFRD22r1 As System.Windows.Forms.GroupBox
+    Friend WithEvents uCProg As System.Windows.Forms.Button
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
 #End Region
 End Class

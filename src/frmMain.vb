@@ -101,4 +101,96 @@ Partial Friend Class frmMain
 	Friend WithEvents Timer1 As System.Windows.Forms.Timer
 	Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
 	Friend WithEvents Label1 As System.Windows.Forms.Label
+
+	''' <summary>
+	''' The board link: the interface board's hidraw device, opened by Initialize / Test
+	''' Communication (shared/board.md).
+	''' </summary>
+	Private link As System.IO.FileStream
+
+	''' <summary>
+	''' Tells the user which form failed and why.
+	''' </summary>
+	Friend Sub HandleException(ByVal formName As String, ByVal ex As Exception)
+		MsgBox(formName & " failed: " & ex.Message, MsgBoxStyle.Exclamation, Text)
+	End Sub
+
+	''' <summary>
+	''' Opens the device in the BoardDevice setting (default /dev/hidraw0) afresh.
+	''' </summary>
+	Private Sub OpenLink()
+		If link IsNot Nothing Then link.Dispose()
+		link = Nothing
+		Dim path As String = If(System.Configuration.ConfigurationManager.AppSettings("BoardDevice"), "/dev/hidraw0")
+		link = New System.IO.FileStream(path, System.IO.FileMode.Open, System.IO.FileAccess.ReadWrite, System.IO.FileShare.ReadWrite, 1)
+	End Sub
+
+	''' <summary>
+	''' Sends one output report (report ID 0, the command, its arguments, zeros) and returns the
+	''' 64-byte answer: count data bytes, then donebyte. A board that does not answer within a
+	''' second closes the link, so a call never hangs.
+	''' </summary>
+	Private Function BoardCommand(ByVal count As Integer, ByVal ParamArray command() As Byte) As Byte()
+		If link Is Nothing Then Throw New System.IO.IOException("The board link is not open: press Initialize / Test Communication.")
+		Dim report(64) As Byte
+		Dim answer(63) As Byte
+		Dim stream As System.IO.FileStream = link
+		command.CopyTo(report, 1)
+		Dim exchange As Task = Task.Run(
+			Sub()
+				stream.Write(report, 0, report.Length)
+				stream.Flush()
+				Dim got As Integer = 0
+				Do While got < answer.Length
+					Dim n As Integer = stream.Read(answer, got, answer.Length - got)
+					If n = 0 Then Throw New System.IO.EndOfStreamException("The board closed the link.")
+					got += n
+				Loop
+			End Sub)
+		Try
+			If Not exchange.Wait(1000) Then
+				link.Dispose()
+				link = Nothing
+				Throw New TimeoutException("The board did not answer.")
+			End If
+		Catch ex As AggregateException
+			Throw ex.InnerException
+		End Try
+		If answer(count) <> donebyte Then
+			If answer(0) = FailureCode And command.Length > 1 Then Throw New System.IO.IOException("Device " & Hex(command(1)) & "h did not acknowledge.")
+			Throw New System.IO.IOException("The board gave no valid answer to command " & Hex(command(0)) & "h.")
+		End If
+		Return answer
+	End Function
+
+	Friend Sub Writebyte(ByVal dev As Byte, ByVal addr As Byte, ByVal data As Byte)
+		BoardCommand(0, dotwpacketwrite, dev, addr, 1, data)
+	End Sub
+
+	Friend Function Readbyte(ByVal dev As Byte, ByVal addr As Byte) As Byte
+		Return BoardCommand(1, dotwpacketread, dev, addr, 1)(0)
+	End Function
+
+	''' <summary>
+	''' Reads count bytes from addr on, in chunks of at most 60 (one answer report each).
+	''' </summary>
+	Friend Function readpacket(ByVal dev As Byte, ByVal addr As Byte, ByVal count As Integer) As Byte()
+		Dim data(count - 1) As Byte
+		For start As Integer = 0 To count - 1 Step 60
+			Dim n As Integer = Math.Min(60, count - start)
+			Array.Copy(BoardCommand(n, dotwpacketread, dev, CByte((addr + start) And &HFF), CByte(n)), 0, data, start, n)
+		Next
+		Return data
+	End Function
+
+	''' <summary>
+	''' Writes the device's 8-byte page from data(0) to data(7); the callers' arrays have a spare
+	''' slot at the end.
+	''' </summary>
+	Friend Sub WritePacket(ByVal dev As Byte, ByVal addr As Byte, ByVal data() As Byte)
+		Dim command(11) As Byte
+		command(0) = dotwpacketwrite : command(1) = dev : command(2) = addr : command(3) = 8
+		Array.Copy(data, 0, command, 4, 8)
+		BoardCommand(0, command)
+	End Sub
 End Class

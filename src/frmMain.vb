@@ -103,6 +103,144 @@ Partial Friend Class frmMain
 	Friend WithEvents Label1 As System.Windows.Forms.Label
 
 	''' <summary>
+	''' Initialize / Test Communication: opens the link afresh, checks the interface board with
+	''' doinit and lists each HFRD 22 board whose devices answer.
+	''' </summary>
+	Private Sub InitPCB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InitPCB.Click
+		Timer1.Enabled = False
+		UpdateT.Enabled = False
+		USBOK.Visible = False
+		List1.Items.Clear()
+		List1.Enabled = False
+		ConfigB.Enabled = False
+		Try
+			OpenLink()
+			BoardCommand(0, doinit)
+		Catch ex As Exception
+			MsgBox("No evaluation board answers: " & ex.Message, MsgBoxStyle.Exclamation, Text)
+			Exit Sub
+		End Try
+		USBOK.Visible = True
+		' HFRD 22-1 and 22-8 share one address; 22-2 is told from 22-3 by its DS3902 answering too.
+		If Answers(RD22r1) Then List1.Items.Add("HFRD 22-1")
+		If Answers(RD22r2m1) Then List1.Items.Add(If(Answers(RD22r2m2), "HFRD 22-2", "HFRD 22-3"))
+		If Answers(RD22r8) Then List1.Items.Add("HFRD 22-8")
+		If List1.Items.Count = 0 Then
+			MsgBox("The interface board answers, but no HFRD 22 board is on its bus.", MsgBoxStyle.Exclamation, Text)
+			Exit Sub
+		End If
+		List1.Enabled = True
+		ConfigB.Enabled = True
+	End Sub
+
+	Private Function Answers(ByVal dev As Byte) As Boolean
+		Try
+			Readbyte(dev, 0)
+			Return True
+		Catch ex As Exception
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
+	''' Configure: shows the selected board's panel, sets up its display choices and starts the
+	''' timers.
+	''' </summary>
+	Private Sub ConfigB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigB.Click
+		Try
+			If List1.SelectedIndex < 0 Then
+				MsgBox("Highlight a board in the list, then press Configure.", MsgBoxStyle.Information, Text)
+				Exit Sub
+			End If
+			Dim board As String = List1.SelectedItem
+			HFRD22r1.Visible = board = "HFRD 22-1"
+			HFRD22r2.Visible = board = "HFRD 22-2"
+			HFRD22r3.Visible = board = "HFRD 22-3"
+			HFRD22r8.Visible = board = "HFRD 22-8"
+			VMONIC = &H90
+			IMONIC = &H92
+			' Nominal resistors: 200 ohms a step, and (0) so that CalRVal gives 1 + 0.2 * position
+			' kOhms at 25 C; no temperature terms.
+			For Each rcal() As Double In {RCal0, RCal1}
+				Array.Clear(rcal, 0, rcal.Length)
+				rcal(0) = 1000 - 4.5680475 * 200
+				rcal(3) = 100
+				rcal(4) = 100
+			Next
+			If HFRD22r2.Visible Then
+				Units.SelectedIndex = 0
+				Resistance.SelectedIndex = 0
+				MemCom.SelectedIndex = 0
+			ElseIf HFRD22r3.Visible Then
+				DS1863Units.SelectedIndex = 0
+				Resistance2.SelectedIndex = 0
+				MemCom2.SelectedIndex = 0
+			End If
+			TXENABLE.Enabled = True
+			VMUTE.Enabled = True
+			Timer1.Enabled = True
+			UpdateT.Enabled = True
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' Refreshes the status LEDs, the two output buttons and the supply monitors.
+	''' </summary>
+	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+		Dim porta, portb As Byte
+		Dim volts(), amps() As Byte
+		Try
+			porta = BoardCommand(1, doportaread)(0)
+			portb = BoardCommand(1, doportbread)(0)
+			volts = readpacket(VMONIC, 0, 8)
+			amps = readpacket(IMONIC, 0, 6)
+		Catch ex As Exception
+			' A failed read skips this tick; the next one tries again.
+			Exit Sub
+		End Try
+		' A pin that is set lights its LED.
+		RXLOS.Visible = (porta And LOSPIN) <> 0
+		PSLOL.Visible = (porta And GPIO1PIN) <> 0
+		PDLOL.Visible = (porta And GPIO2PIN) <> 0
+		MPOK.Visible = (portb And MPOKPIN) <> 0
+		EPOK.Visible = (portb And EPOKPIN) <> 0
+		TXFAIL.Visible = (portb And FAILPIN) <> 0
+		APDCL.Visible = (portb And CLPIN) <> 0
+		PFERR.Visible = (portb And &H10) <> 0
+		TXENABLE.Text = If((porta And TXENPIN) <> 0, "EN", "DIS")
+		VMUTE.Text = If((portb And MUTEPIN) <> 0, "ON", "MUTE")
+		' Channel k is the word at 2k: 100 uV and 10 uA a count.
+		Dim k As Integer = 0
+		For Each pair() As TextBox In {New TextBox() {VVID, IVID}, New TextBox() {VTX, ITX}, New TextBox() {VRX, IRX}, New TextBox() {VPIN, Nothing}}
+			pair(0).Text = Format(MonToDec(volts(2 * k), volts(2 * k + 1)) * 0.0001, "0.000")
+			If pair(1) IsNot Nothing Then pair(1).Text = Format(MonToDec(amps(2 * k), amps(2 * k + 1)) * 0.01, "0.000")
+			k += 1
+		Next
+	End Sub
+
+	Private Sub TXENABLE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TXENABLE.Click
+		Try
+			Dim porta As Byte = BoardCommand(1, doportaread)(0) Xor TXENPIN
+			BoardCommand(0, doportacontrol, porta)
+			TXENABLE.Text = If((porta And TXENPIN) <> 0, "EN", "DIS")
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	Private Sub VMUTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VMUTE.Click
+		Try
+			Dim portb As Byte = BoardCommand(1, doportbread)(0) Xor MUTEPIN
+			BoardCommand(0, doportbcontrol, portb)
+			VMUTE.Text = If((portb And MUTEPIN) <> 0, "ON", "MUTE")
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	''' <summary>
 	''' The board link: the interface board's hidraw device, opened by Initialize / Test
 	''' Communication (shared/board.md).
 	''' </summary>

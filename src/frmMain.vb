@@ -241,6 +241,185 @@ Partial Friend Class frmMain
 	End Sub
 
 	''' <summary>
+	''' Refreshes the configured panel's monitors and settings. A failed read skips the tick, as
+	''' Timer1's do.
+	''' </summary>
+	Private Sub UpdateT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateT.Tick
+		Try
+			If HFRD22r2.Visible Then ShowDS1859()
+		Catch ex As Exception
+		End Try
+	End Sub
+
+	Private Sub Units_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Units.SelectedIndexChanged, Resistance.SelectedIndexChanged
+		Try
+			ShowDS1859()
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' Shows the DS1859 monitors in the unit Units selects, and the resistor settings (the
+	''' DS1859's in force, the DS3902's registers) in the view Resistance selects.
+	''' </summary>
+	Private Sub ShowDS1859()
+		Dim celsius As Double = ShowMonitors(Units.SelectedIndex, MonitorCounts(RD22r2m1, True), Temp, Supply, APDC, APDV, RxPWR)
+		ModR.Text = ResistorText(InForce(RD22r2m1, 3, 2, 72, celsius), RCal1, 0.1, celsius)
+		APDR.Text = ResistorText(InForce(RD22r2m1, 2, 2, 72, celsius), RCal0, 18, celsius)
+		' The DS3902's resistors have no calibration constants: the resistance views show them in hex.
+		Dim ds3902() As Byte = readpacket(RD22r2m2, &HF8, 2)
+		APCR.Text = ByteText(ds3902(0), Resistance.SelectedIndex = 1)
+		VidR.Text = ByteText(ds3902(1), Resistance.SelectedIndex = 1)
+	End Sub
+
+	''' <summary>
+	''' The temperature, supply and MON1-MON3 counts at 60h-69h, through MonToDec (12 bits) or
+	''' MonToDec2.
+	''' </summary>
+	Private Function MonitorCounts(ByVal dev As Byte, ByVal twelveBits As Boolean) As Double()
+		Dim words() As Byte = readpacket(dev, &H60, 10)
+		Dim counts(4) As Double
+		For k As Integer = 0 To 4
+			counts(k) = If(twelveBits, MonToDec(words(2 * k), words(2 * k + 1)), MonToDec2(words(2 * k), words(2 * k + 1)))
+		Next
+		Return counts
+	End Function
+
+	''' <summary>
+	''' Shows five monitor counts as hex, decimal or calibrated values (C from two's complement
+	''' 1/256 steps, the supply in 100 uV steps, MON1-MON3 in 38.147 uV steps, both in volts) and
+	''' returns the temperature in C.
+	''' </summary>
+	Private Function ShowMonitors(ByVal unit As Integer, ByVal counts() As Double, ByVal ParamArray boxes() As TextBox) As Double
+		Dim celsius As Double = If(counts(0) >= 32768, counts(0) - 65536, counts(0)) / 256
+		Dim volts() As Double = {0, 0.0001, 0.000038147, 0.000038147, 0.000038147}
+		For k As Integer = 0 To 4
+			Select Case unit
+				Case 0
+					boxes(k).Text = Hex(counts(k)) & "h"
+				Case 1
+					boxes(k).Text = CStr(counts(k))
+				Case 2
+					boxes(k).Text = Format(If(k = 0, celsius, counts(k) * volts(k)), "0.000")
+			End Select
+		Next
+		Return celsius
+	End Function
+
+	''' <summary>
+	''' The setting in force: the table's entry for the present temperature (entry i stands for
+	''' -40 C + i steps), the index clamped to the table.
+	''' </summary>
+	Private Function InForce(ByVal dev As Byte, ByVal table As Byte, ByVal stepC As Integer, ByVal entries As Integer, ByVal celsius As Double) As Byte
+		Writebyte(dev, &H7F, table)
+		Return Readbyte(dev, CByte(&H80 + Math.Max(0, Math.Min(entries - 1, Int((celsius + 40) / stepC)))))
+	End Function
+
+	Private Function ByteText(ByVal value As Byte, ByVal inDecimal As Boolean) As String
+		Return If(inDecimal, CStr(value), Hex(value) & "h")
+	End Function
+
+	''' <summary>
+	''' A DS1859 resistor position in the view Resistance selects; the resistances as
+	''' TempSetting.ohms computes them, with pin added to the total pin resistance.
+	''' </summary>
+	Private Function ResistorText(ByVal pos As Byte, ByVal rcal() As Double, ByVal pin As Double, ByVal celsius As Double) As String
+		Select Case Resistance.SelectedIndex
+			Case 2
+				Return Format(CalRVal(pos, rcal, celsius), "fixed")
+			Case 3
+				Return Format(CalRVal(pos, rcal, celsius) + pin, "fixed")
+			Case Else
+				Return ByteText(pos, Resistance.SelectedIndex = 1)
+		End Select
+	End Function
+
+	''' <summary>
+	''' Set Values under APDR (Command5) and ModR (Command6): the lookup-table dialog for that
+	''' resistor; it turns UpdateT back on when it closes.
+	''' </summary>
+	Private Sub Command5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command5.Click, Command6.Click
+		MODAPD = sender Is Command5
+		UpdateT.Enabled = False
+		TempSetting.Show()
+	End Sub
+
+	Private Sub Command7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command7.Click
+		SetDS3902(&HF8, "APC set current")
+	End Sub
+
+	Private Sub Command8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command8.Click
+		SetDS3902(&HF9, "video gain")
+	End Sub
+
+	''' <summary>
+	''' Asks for a DS3902 register's new value, in decimal where Resistance shows decimal and in
+	''' hex otherwise, writes it and shows it.
+	''' </summary>
+	Private Sub SetDS3902(ByVal addr As Byte, ByVal what As String)
+		Try
+			Dim inDecimal As Boolean = Resistance.SelectedIndex = 1
+			Dim answer As String = Trim(InputBox("New " & what & " setting, " & If(inDecimal, "0 to 255:", "00 to FF (hex):"), Text))
+			Dim value As Integer
+			If answer = "" Then
+				MsgBox("No value was given, so nothing was written.", MsgBoxStyle.Information, Text)
+			ElseIf Not Integer.TryParse(answer, If(inDecimal, Globalization.NumberStyles.None, Globalization.NumberStyles.AllowHexSpecifier), Nothing, value) OrElse value > 255 Then
+				MsgBox(answer & " is not a byte (" & If(inDecimal, "0 to 255", "00 to FF") & "), so nothing was written.", MsgBoxStyle.Exclamation, Text)
+			Else
+				Writebyte(RD22r2m2, addr, CByte(value))
+				ShowDS1859()
+			End If
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	Private Sub MemCom_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemCom.SelectedIndexChanged
+		Try
+			Writebyte(RD22r2m1, &H7F, MemCom.SelectedIndex)
+			' Table 00 is the lower memory, Table 01 offers all of 80h-FFh, the lookup tables 72 entries.
+			AddSpace.Text = {"00h - 7Fh", "80h - FFh", "80h - C7h", "80h - C7h"}(MemCom.SelectedIndex)
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' Keeps the two-digit hex boxes valid, as the dialogs' TextBox1_TextChanged does.
+	''' </summary>
+	Private Sub ByteAdd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByteAdd.TextChanged, ByteData.TextChanged
+		Try
+			Dim box As TextBox = sender
+			box.Text = checkvalue(box.Text)
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	Private Sub cmdRdByte_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRdByte.Click, cmdWrByte.Click
+		Try
+			MemoryByte(RD22r2m1, MemCom, ByteAdd, ByteData, sender Is cmdWrByte)
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' Reads the byte at the address box into the data box (two hex digits), or writes the data
+	''' box to the address, in the table that the combo box selects.
+	''' </summary>
+	Private Sub MemoryByte(ByVal dev As Byte, ByVal table As ComboBox, ByVal addr As TextBox, ByVal data As TextBox, ByVal write As Boolean)
+		' UpdateT switches tables too, so the chosen one is selected again first.
+		Writebyte(dev, &H7F, table.SelectedIndex)
+		If write Then
+			Writebyte(dev, CByte("&H" & addr.Text), CByte("&H" & data.Text))
+		Else
+			data.Text = Hex(Readbyte(dev, CByte("&H" & addr.Text))).PadLeft(2, "0"c)
+		End If
+	End Sub
+
+	''' <summary>
 	''' The board link: the interface board's hidraw device, opened by Initialize / Test
 	''' Communication (shared/board.md).
 	''' </summary>

@@ -7,6 +7,10 @@ Public Class LinkTests
     Friend Shared Sub Configure(ByVal name As String, ByVal ParamArray presets() As String)
         StartBoard(name, presets)
         Run(Sub()
+                ' A dialog that an earlier test left open is closed first.
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Main).ToList()
+                    dialog.Close()
+                Next
                 Main.InitPCB.PerformClick()
                 Main.List1.SelectedItem = "HFRD " & name
                 Main.ConfigB.PerformClick()

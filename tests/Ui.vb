@@ -57,6 +57,11 @@ Friend Module Ui
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
                 f.Close()
+            ElseIf f.GetType() Is GetType(Form) Then
+                ' Mono's InputBox: a plain form with a text box, OK and Cancel.
+                Dim buttons = f.Controls.OfType(Of Button)()
+                If InputAnswer IsNot Nothing Then f.Controls.OfType(Of TextBox)().Single().Text = InputAnswer
+                buttons.Single(Function(b) b.Text = If(InputAnswer Is Nothing, "Cancel", "OK")).PerformClick()
             End If
         Next
     End Sub

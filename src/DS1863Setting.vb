@@ -204,8 +204,9 @@ LOOP1:
                 ReDim calvalue(sele)
                 For i = 0 To sele - 1
                     sindex(i) = values.SelectedIndices(i)
-                    ' The temperature is -40 + 2 * index, so index 10 gives -20.
-                    valuesa(i) = 2 * sindex(i) - 40
+                    ' The temperature is -40 + 4 * index in the APC table and -40 + 2 * index in
+                    ' the modulation table, so index 10 gives 0 or -20.
+                    valuesa(i) = If(APCMOD, 4, 2) * sindex(i) - 40
                     warned(i) = False
                 Next
             Else

@@ -247,6 +247,7 @@ Partial Friend Class frmMain
 	Private Sub UpdateT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateT.Tick
 		Try
 			If HFRD22r2.Visible Then ShowDS1859()
+			If HFRD22r3.Visible Then ShowDS1863()
 		Catch ex As Exception
 		End Try
 	End Sub
@@ -417,6 +418,79 @@ Partial Friend Class frmMain
 		Else
 			data.Text = Hex(Readbyte(dev, CByte("&H" & addr.Text))).PadLeft(2, "0"c)
 		End If
+	End Sub
+
+	''' <summary>
+	''' Shows the DS1863 monitors in the unit DS1863Units selects, and the APC (Table 05, 4 C steps)
+	''' and modulation (Table 04, 2 C steps) settings in force in hex or decimal as Resistance2
+	''' selects.
+	''' </summary>
+	Private Sub ShowDS1863()
+		Dim celsius As Double = ShowMonitors(DS1863Units.SelectedIndex, MonitorCounts(RD22r3, False), DS1863Temp, DS1863Supply, DS1863Bias, DS1863VidPwr, DS1863RxPwr)
+		APCS.Text = ByteText(InForce(RD22r3, 5, 4, 36, celsius), Resistance2.SelectedIndex = 1)
+		MODS.Text = ByteText(InForce(RD22r3, 4, 2, 72, celsius), Resistance2.SelectedIndex = 1)
+	End Sub
+
+	''' <summary>
+	''' Set Values under APCS (Button6) and MODS (Button5): the DS1863 lookup-table dialog for that
+	''' setting; it turns UpdateT back on when it closes.
+	''' </summary>
+	Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click, Button5.Click
+		APCMOD = sender Is Button6
+		UpdateT.Enabled = False
+		DS1863Setting.Show()
+	End Sub
+
+	Private Sub MemCom2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemCom2.SelectedIndexChanged
+		Try
+			Writebyte(RD22r3, &H7F, MemCom2.SelectedIndex)
+			' Tables 01 to 03 offer all of 80h-FFh; Table 04 holds 72 entries, Table 05 36.
+			AddSpace2.Text = {"00h - 7Fh", "80h - FFh", "80h - FFh", "80h - FFh", "80h - C7h", "80h - A3h"}(MemCom2.SelectedIndex)
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	Private Sub cmdRdByte2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRdByte2.Click, cmdWrByte2.Click
+		Try
+			MemoryByte(RD22r3, MemCom2, ByteAdd2, ByteData2, sender Is cmdWrByte2)
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	''' <summary>
+	''' The HFRD 22-8 choices, in the order of their registers 00h to 05h.
+	''' </summary>
+	Private ReadOnly Property Choices As ComboBox()
+		Get
+			Return {MAX3892REF, MAX3892PCLK, MAX3882REF, MAX3882PLL, MAX3882DATA, BurstEnable}
+		End Get
+	End Property
+
+	Private Sub MAX3892REF_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MAX3892REF.SelectedIndexChanged, MAX3892PCLK.SelectedIndexChanged, MAX3882REF.SelectedIndexChanged, MAX3882PLL.SelectedIndexChanged, MAX3882DATA.SelectedIndexChanged, BurstEnable.SelectedIndexChanged
+		Try
+			WriteChoice(sender)
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
+	End Sub
+
+	Private Sub WriteChoice(ByVal choice As ComboBox)
+		Writebyte(RD22r8, Array.IndexOf(Choices, choice), choice.SelectedIndex)
+	End Sub
+
+	''' <summary>
+	''' Preset Standard Configuration: the first item of each choice, each written to the board.
+	''' </summary>
+	Private Sub Preset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Preset.Click
+		Try
+			For Each choice As ComboBox In Choices
+				If choice.SelectedIndex = 0 Then WriteChoice(choice) Else choice.SelectedIndex = 0
+			Next
+		Catch ex As Exception
+			HandleException(Name, ex)
+		End Try
 	End Sub
 
 	''' <summary>

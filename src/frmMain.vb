@@ -125,6 +125,7 @@ Partial Friend Class frmMain
 		If Answers(RD22r1) Then List1.Items.Add("HFRD 22-1")
 		If Answers(RD22r2m1) Then List1.Items.Add(If(Answers(RD22r2m2), "HFRD 22-2", "HFRD 22-3"))
 		If Answers(RD22r8) Then List1.Items.Add("HFRD 22-8")
+		' USB OK stays lit when no HFRD board answers: the link itself works.
 		If List1.Items.Count = 0 Then
 			MsgBox("The interface board answers, but no HFRD 22 board is on its bus.", MsgBoxStyle.Exclamation, Text)
 			Exit Sub
@@ -209,6 +210,7 @@ Partial Friend Class frmMain
 		TXFAIL.Visible = (portb And FAILPIN) <> 0
 		APDCL.Visible = (portb And CLPIN) <> 0
 		PFERR.Visible = (portb And &H10) <> 0
+		' A set output pin enables TX and turns video on, as the designer's starting texts imply.
 		TXENABLE.Text = If((porta And TXENPIN) <> 0, "EN", "DIS")
 		VMUTE.Text = If((portb And MUTEPIN) <> 0, "ON", "MUTE")
 		' Channel k is the word at 2k: 100 uV and 10 uA a count.

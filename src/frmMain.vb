@@ -158,6 +158,12 @@ Partial Friend Class frmMain
 			HFRD22r2.Visible = board = "HFRD 22-2"
 			HFRD22r3.Visible = board = "HFRD 22-3"
 			HFRD22r8.Visible = board = "HFRD 22-8"
+			' Panel1's LEDs (external power OK, serializer and deserializer LOL, FIFO error) are the
+			' HFRD 22-8's: with it Panel1 shows, labels included; with any other board it is hidden.
+			Panel1.Visible = HFRD22r8.Visible
+			For Each label As Label In {_Label31_0, Label35, Label36, _Label31_1}
+				label.Visible = HFRD22r8.Visible
+			Next
 			VMONIC = &H90
 			IMONIC = &H92
 			' Nominal resistors: 200 ohms a step, and (0) so that CalRVal gives 1 + 0.2 * position

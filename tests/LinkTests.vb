@@ -51,6 +51,11 @@ Public Class LinkTests
                 Assert.True(Main.HFRD22r8.Visible)
                 Assert.False(Main.HFRD22r1.Visible Or Main.HFRD22r2.Visible Or Main.HFRD22r3.Visible)
                 Assert.True(Main.Timer1.Enabled And Main.UpdateT.Enabled)
+                Assert.True(Main.Panel1.Visible And Main._Label31_0.Visible And Main.Label35.Visible And Main.Label36.Visible And Main._Label31_1.Visible)
+                ' The 22-8's device answers for HFRD 22-1 as well.
+                Main.List1.SelectedItem = "HFRD 22-1"
+                Main.ConfigB.PerformClick()
+                Assert.False(Main.Panel1.Visible)
             End Sub)
     End Sub
 

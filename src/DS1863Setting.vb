@@ -87,7 +87,8 @@ LOOP1:
         Dim T0 As Double
         Try
             T0 = Dec * 0.2 + 1
-            t = (-40) + (Temp * 2)
+            ' Temp is the table index: 4 degree steps in the APC table, 2 in the modulation table.
+            t = (-40) + (Temp * If(APCMOD, 4, 2))
             If ComboBox1.SelectedIndex = 2 Then
                 If APCMOD Then
                     Return Format(Str(CalVOIVal(Dec, RCal0, t)), "fixed")
@@ -274,7 +275,7 @@ LOOP1:
                     Case 1
                         CALVAL.Items.Add(Str(valuesa(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(calvalue(i)))
                     Case 2
-                        CALVAL.Items.Add(Str(valuesa(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(VOI(calvalue(i), i)) & "kOhms")
+                        CALVAL.Items.Add(Str(valuesa(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(VOI(calvalue(i), sindex(i))) & "kOhms")
                 End Select
                 If warned(i) Then
                     ' Highlighting only marks the clamped rows. The values themselves are already

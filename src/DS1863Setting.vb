@@ -193,6 +193,9 @@ LOOP1:
         Try
             updatedmodel = False
             sele = values.SelectedIndices.Count
+            ' Fill stays off until this CAL has calculated every value, so an early exit or a
+            ' coefficient that is no number never leaves Fill writing old or zeroed values.
+            EQFILL.Enabled = False
 
             CALVAL.Items.Clear()
             If sele >= 1 Then
@@ -220,7 +223,6 @@ LOOP1:
             End If
             Dim currentselection As Integer
             currentselection = ComboBox1.SelectedIndex
-            EQFILL.Enabled = True
             A = CDbl(AVAL.Text)
             B = CDbl(BVAL.Text)
             If ComboBox2.SelectedIndex >= 3 Then
@@ -268,6 +270,7 @@ LOOP1:
                 End If
                 calvalue(i) = dct(i)
             Next
+            EQFILL.Enabled = True
             For i = 0 To sele - 1
                 Select Case ComboBox1.SelectedIndex 'which units to write
                     Case 0
@@ -395,8 +398,9 @@ LOOP1:
 
     Private Sub values_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles values.SelectedIndexChanged
         ' A new selection no longer matches the order of calvalue, so the calculated list is
-        ' cleared.
+        ' cleared and Fill waits for the next CAL.
         CALVAL.Items.Clear()
+        EQFILL.Enabled = False
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -146,6 +146,9 @@ Public Class TempSetting
         Dim A, B, C As Double
         Try
             t = False
+            ' Fill stays off until this CAL has calculated every value, so an early exit or a
+            ' coefficient that is no number never leaves Fill writing old or zeroed values.
+            EQFILL.Enabled = False
             cnt = values.SelectedIndices.Count
             CALVAL.Items.Clear()
             If cnt >= 1 Then
@@ -168,8 +171,6 @@ Public Class TempSetting
                 Exit Sub
             End If
             index = ComboBox1.SelectedIndex
-            ' Fill is enabled only after inputs pass the checks above. It writes from calvalue.
-            EQFILL.Enabled = True
             'calculate the values
             A = AVAL.Text
             B = BVAL.Text
@@ -205,6 +206,8 @@ Public Class TempSetting
 
                 calvalue(i) = datavalue(i)
             Next i
+            ' Fill writes from calvalue, which now holds a value for every selected entry.
+            EQFILL.Enabled = True
             For i = 0 To cnt - 1
                 Select Case ComboBox1.SelectedIndex
                     Case 0
@@ -341,8 +344,10 @@ Public Class TempSetting
 
     
     Private Sub values_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles values.SelectedIndexChanged
-        ' Calculated values belong to the old selection, so they are cleared.
+        ' Calculated values belong to the old selection, so they are cleared and Fill waits for
+        ' the next CAL.
         CALVAL.Items.Clear()
+        EQFILL.Enabled = False
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

@@ -169,6 +169,14 @@ Public Class HFRD22r2Tests
                 Dialog.CVAL.Text = "2"
                 Dialog.EQCAL.PerformClick()
                 Assert.Equal({" 0" & vbTab & " 1", " 10" & vbTab & " 101"}, Dialog.CALVAL.Items.Cast(Of String)().Select(Function(x) x.Substring(0, x.LastIndexOf(vbTab))))
+                ' A new selection, or a CAL that fails on a lone dot, leaves Fill off.
+                Dialog.values.SetSelected(21, True)
+                Assert.False(Dialog.EQFILL.Enabled)
+                Dialog.values.SetSelected(21, False)
+                Dialog.EQCAL.PerformClick()
+                Dialog.AVAL.Text = "."
+                Dialog.EQCAL.PerformClick()
+                Assert.False(Dialog.EQFILL.Enabled)
                 Dialog.ComboBox2.SelectedIndex = 2
                 Dialog.AVAL.Text = "2"
                 Dialog.CVAL.Text = "0.01"
@@ -194,5 +202,6 @@ Public Class HFRD22r2Tests
                 Dialog.Close()
                 Assert.True(Main.UpdateT.Enabled)
             End Sub)
+        Assert.Contains("TempSetting failed", Assert.Single(Messages))
     End Sub
 End Class

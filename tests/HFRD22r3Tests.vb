@@ -145,6 +145,18 @@ Public Class HFRD22r3Tests
                 Assert.Equal(New Byte() {0, 0, 117}, {entries(0), entries(1), entries(20)})
             End Sub)
         Assert.All(Messages, Sub(m) Assert.Contains("forced within the range", m))
+        ' A new selection, or a CAL that fails on the blank D, leaves Fill off.
+        Run(Sub()
+                Dialog.values.SetSelected(30, True)
+                Dialog.EQCAL.PerformClick()
+                Dialog.values.SetSelected(31, True)
+                Assert.False(Dialog.EQFILL.Enabled)
+                Dialog.EQCAL.PerformClick()
+                Dialog.DVAL.Text = ""
+                Dialog.EQCAL.PerformClick()
+                Assert.False(Dialog.EQFILL.Enabled)
+            End Sub)
+        Assert.Contains("DS1863Setting failed", Assert.Single(Messages))
     End Sub
 
     <Fact>

@@ -26,7 +26,7 @@ Public Class DS1863Setting
         End Try
     End Sub
     Private Sub ReadValues()
-        Dim i As Integer
+        Dim i, tries As Integer
         Dim temps() As Byte
         Try
             values.Items.Clear()
@@ -38,9 +38,11 @@ Public Class DS1863Setting
 LOOP1:
             ' The table number (5 with APCMOD, else 4) is written at 7Fh of device A2h and must
             ' read back unchanged before the entries from 80h are read or written. The loop
-            ' repeats until it does.
+            ' repeats until it does, and gives up after ten tries.
             frmMain.Writebyte(&HA2, &H7F, CByte(i))
             If frmMain.Readbyte(&HA2, &H7F) <> CByte(i) Then
+                tries += 1
+                If tries = 10 Then Throw New System.IO.IOException("Table " & i & " could not be selected: 7Fh did not read back.")
                 GoTo LOOP1
             End If
             If APCMOD Then
@@ -353,7 +355,7 @@ LOOP1:
 
     Private Sub EQFILL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQFILL.Click
         Dim syst(8) As Byte
-        Dim i, sele As Integer
+        Dim i, sele, tries As Integer
         Dim indexer() As Byte
         Dim packetlength As Integer
         Try
@@ -367,6 +369,8 @@ LOOP1:
 LOOP1:
             frmMain.Writebyte(&HA2, &H7F, CByte(i))
             If frmMain.Readbyte(&HA2, &H7F) <> CByte(i) Then
+                tries += 1
+                If tries = 10 Then Throw New System.IO.IOException("Table " & i & " could not be selected: 7Fh did not read back.")
                 GoTo LOOP1
             End If
             sele = values.SelectedIndices.Count
@@ -405,7 +409,7 @@ LOOP1:
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim fillval As Byte
-        Dim i, sele As Integer
+        Dim i, sele, tries As Integer
         Dim indexer() As Byte
         Dim packetlength As Integer
         Try
@@ -419,6 +423,8 @@ LOOP1:
 LOOP1:
             frmMain.Writebyte(&HA2, &H7F, CByte(i))
             If frmMain.Readbyte(&HA2, &H7F) <> CByte(i) Then
+                tries += 1
+                If tries = 10 Then Throw New System.IO.IOException("Table " & i & " could not be selected: 7Fh did not read back.")
                 GoTo LOOP1
             End If
             sele = values.SelectedIndices.Count

@@ -24,7 +24,7 @@ Public Class TempSetting
 
     End Sub
     Private Sub ReadValues()
-        Dim register As Integer
+        Dim register, tries As Integer
         Dim regvalue(72) As Byte
         Try
             values.Items.Clear()
@@ -37,7 +37,9 @@ Public Class TempSetting
             Do
                 ' Write the page number to register 7Fh and repeat until the device reads it back,
                 ' so the following reads and writes at 80h and up reach the page chosen by MODAPD
-                ' (2 or 3). The loop has no retry limit.
+                ' (2 or 3). The loop gives up after ten tries.
+                tries += 1
+                If tries > 10 Then Throw New System.IO.IOException("Table " & register & " could not be selected: 7Fh did not read back.")
                 frmMain.Writebyte(&HA2, &H7F, CByte(register))
             Loop Until frmMain.Readbyte(&HA2, &H7F) = CByte(register)
             regvalue = frmMain.readpacket(&HA2, &H80, 72)
@@ -290,7 +292,7 @@ Public Class TempSetting
     End Sub
 
     Private Sub EQFILL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQFILL.Click
-        Dim regvalue(8) As Byte, Port, samples As Integer, buffer() As Byte
+        Dim regvalue(8) As Byte, Port, samples, tries As Integer, buffer() As Byte
         Try
             If MODAPD Then
                 Port = 2
@@ -298,6 +300,8 @@ Public Class TempSetting
                 Port = 3
             End If
             Do
+                tries += 1
+                If tries > 10 Then Throw New System.IO.IOException("Table " & Port & " could not be selected: 7Fh did not read back.")
                 frmMain.Writebyte(&HA2, &H7F, CByte(Port))
             Loop Until frmMain.Readbyte(&HA2, &H7F) = CByte(Port)
             samples = values.SelectedIndices.Count
@@ -351,7 +355,7 @@ Public Class TempSetting
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim tempvalue As Byte, regvalue(8) As Byte, Port, samples As Integer, tempp() As Byte, i As Integer
+        Dim tempvalue As Byte, regvalue(8) As Byte, Port, samples, tries As Integer, tempp() As Byte, i As Integer
         Try
             If MODAPD Then
                 Port = 2
@@ -359,6 +363,8 @@ Public Class TempSetting
                 Port = 3
             End If
             Do
+                tries += 1
+                If tries > 10 Then Throw New System.IO.IOException("Table " & Port & " could not be selected: 7Fh did not read back.")
                 frmMain.Writebyte(&HA2, &H7F, CByte(Port))
             Loop Until frmMain.Readbyte(&HA2, &H7F) = CByte(Port)
             samples = values.SelectedIndices.Count

@@ -36,11 +36,11 @@ Public Class DS1863Setting
                 i = 4
             End If
 LOOP1:
-            ' The table number (5 with APCMOD, else 4) is written at 7Fh of device A2h and must
+            ' The table number (5 with APCMOD, else 4) is written at 7Fh of the DS1863 and must
             ' read back unchanged before the entries from 80h are read or written. The loop
             ' repeats until it does, and gives up after ten tries.
-            frmMain.Writebyte(&HA2, &H7F, CByte(i))
-            If frmMain.Readbyte(&HA2, &H7F) <> CByte(i) Then
+            frmMain.Writebyte(RD22r3, &H7F, CByte(i))
+            If frmMain.Readbyte(RD22r3, &H7F) <> CByte(i) Then
                 tries += 1
                 If tries = 10 Then Throw New System.IO.IOException("Table " & i & " could not be selected: 7Fh did not read back.")
                 GoTo LOOP1
@@ -49,7 +49,7 @@ LOOP1:
                 ' With APCMOD there are 36 entries in 4 degree steps: entry 0 is -40C at 80h, and
                 ' entry 35 is 100C at A3h.
                 ReDim temps(36)
-                temps = frmMain.readpacket(&HA2, &H80, 36)
+                temps = frmMain.readpacket(RD22r3, &H80, 36)
                 i = 0
                 Do
                     Select Case ComboBox1.SelectedIndex
@@ -66,7 +66,7 @@ LOOP1:
                 ' Otherwise there are 72 entries in 2 degree steps: entry 0 is -40C at 80h, and
                 ' entry 71 is 102C at C7h.
                 ReDim temps(72)
-                temps = frmMain.readpacket(&HA2, &H80, 72)
+                temps = frmMain.readpacket(RD22r3, &H80, 72)
                 i = 0
             Do
                 Select Case ComboBox1.SelectedIndex
@@ -367,8 +367,8 @@ LOOP1:
                 packetlength = 72
             End If
 LOOP1:
-            frmMain.Writebyte(&HA2, &H7F, CByte(i))
-            If frmMain.Readbyte(&HA2, &H7F) <> CByte(i) Then
+            frmMain.Writebyte(RD22r3, &H7F, CByte(i))
+            If frmMain.Readbyte(RD22r3, &H7F) <> CByte(i) Then
                 tries += 1
                 If tries = 10 Then Throw New System.IO.IOException("Table " & i & " could not be selected: 7Fh did not read back.")
                 GoTo LOOP1
@@ -390,7 +390,7 @@ LOOP1:
                 ' The entry address is 128 plus the list index, so index 5 goes to 85h. The
                 ' largest index, 71, gives 199, which fits in a Byte.
                 indexer(i) = 128 + values.SelectedIndices(i)
-                frmMain.Writebyte(&HA2, indexer(i), (calvalue(i)))
+                frmMain.Writebyte(RD22r3, indexer(i), (calvalue(i)))
             Next
             ' The table is read back from the device, so the list shows what was actually stored.
             ReadValues()
@@ -421,8 +421,8 @@ LOOP1:
                 packetlength = 72
             End If
 LOOP1:
-            frmMain.Writebyte(&HA2, &H7F, CByte(i))
-            If frmMain.Readbyte(&HA2, &H7F) <> CByte(i) Then
+            frmMain.Writebyte(RD22r3, &H7F, CByte(i))
+            If frmMain.Readbyte(RD22r3, &H7F) <> CByte(i) Then
                 tries += 1
                 If tries = 10 Then Throw New System.IO.IOException("Table " & i & " could not be selected: 7Fh did not read back.")
                 GoTo LOOP1
@@ -449,7 +449,7 @@ LOOP1:
             ReDim indexer(sele)
             For i = 0 To sele - 1
                 indexer(i) = 128 + values.SelectedIndices(i)
-                frmMain.Writebyte(&HA2, indexer(i), fillval)
+                frmMain.Writebyte(RD22r3, indexer(i), fillval)
             Next
             ReadValues()
             CALVAL.Items.Clear()

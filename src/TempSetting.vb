@@ -40,9 +40,9 @@ Public Class TempSetting
                 ' (2 or 3). The loop gives up after ten tries.
                 tries += 1
                 If tries > 10 Then Throw New System.IO.IOException("Table " & register & " could not be selected: 7Fh did not read back.")
-                frmMain.Writebyte(&HA2, &H7F, CByte(register))
-            Loop Until frmMain.Readbyte(&HA2, &H7F) = CByte(register)
-            regvalue = frmMain.readpacket(&HA2, &H80, 72)
+                frmMain.Writebyte(RD22r2m1, &H7F, CByte(register))
+            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(register)
+            regvalue = frmMain.readpacket(RD22r2m1, &H80, 72)
 
             ' Entry i is at address 80h + i and stands for -40 + 2*i deg C, so the 72 entries
             ' cover -40 to 102 C. For example, i = 71 is C7h at 102 C.
@@ -302,8 +302,8 @@ Public Class TempSetting
             Do
                 tries += 1
                 If tries > 10 Then Throw New System.IO.IOException("Table " & Port & " could not be selected: 7Fh did not read back.")
-                frmMain.Writebyte(&HA2, &H7F, CByte(Port))
-            Loop Until frmMain.Readbyte(&HA2, &H7F) = CByte(Port)
+                frmMain.Writebyte(RD22r2m1, &H7F, CByte(Port))
+            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(Port)
             samples = values.SelectedIndices.Count
 
             'write selected data using packet write
@@ -328,7 +328,7 @@ Public Class TempSetting
                     For k = 0 To 7
                         regvalue(k) = calvalue(k + i * 8)
                     Next k
-                    frmMain.WritePacket(&HA2, buffer(0), regvalue)
+                    frmMain.WritePacket(RD22r2m1, buffer(0), regvalue)
                 Next i
             Else
                 ReDim buffer(samples)
@@ -336,7 +336,7 @@ Public Class TempSetting
                     buffer(i) = 128 + values.SelectedIndices(i)
                     ' calvalue(i) was computed by EQCAL for SelectedIndices(i), so the selection
                     ' must be the same as when CAL was pressed.
-                    frmMain.Writebyte(&HA2, buffer(i), calvalue(i))
+                    frmMain.Writebyte(RD22r2m1, buffer(i), calvalue(i))
                 Next i
             End If
             ReadValues()
@@ -365,8 +365,8 @@ Public Class TempSetting
             Do
                 tries += 1
                 If tries > 10 Then Throw New System.IO.IOException("Table " & Port & " could not be selected: 7Fh did not read back.")
-                frmMain.Writebyte(&HA2, &H7F, CByte(Port))
-            Loop Until frmMain.Readbyte(&HA2, &H7F) = CByte(Port)
+                frmMain.Writebyte(RD22r2m1, &H7F, CByte(Port))
+            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(Port)
             samples = values.SelectedIndices.Count
             If samples = 0 Then MsgBox("No Memory Locations were Selected") : Exit Sub
             CALVAL.Items.Clear()
@@ -391,14 +391,14 @@ Public Class TempSetting
                 CALVAL.Items.Clear()
                 For i = 0 To 8
                     tempp(0) = 128 + i * 8
-                    frmMain.WritePacket(&HA2, tempp(0), regvalue)
+                    frmMain.WritePacket(RD22r2m1, tempp(0), regvalue)
                 Next i
             Else
                 'do direct memory write for each value
                 ReDim tempp(samples)
                 For i = 0 To samples - 1
                     tempp(i) = 128 + values.SelectedIndices(i)
-                    frmMain.Writebyte(&HA2, tempp(i), tempvalue)
+                    frmMain.Writebyte(RD22r2m1, tempp(i), tempvalue)
                 Next i
             End If
             ReadValues()

@@ -1,7 +1,7 @@
 Public Class DS1863Setting
     Public calvalue() As Byte
     Public HEXDEC As Boolean
-    Private Sub TempSetting_unLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub DS1863Setting_unLoad(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' This runs however the form closes, so UpdateT is re-enabled on every exit path.
             frmMain.UpdateT.Enabled = True
@@ -11,7 +11,7 @@ Public Class DS1863Setting
 
     End Sub
 
-    Private Sub TempSetting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DS1863Setting_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' Assigning SelectedIndex raises ComboBox1_SelectedIndexChanged, which already reads
             ' the table once before the call below.

@@ -84,13 +84,13 @@ LOOP1:
             frmMain.HandleException(Me.Name, ex)
         End Try
     End Sub
-    Private Function VOI(ByRef Dec As Byte, ByRef Temp As Byte) As String
+    Private Function VOI(ByRef Dec As Byte, ByRef index As Byte) As String
         Dim t As Double
         Dim T0 As Double
         Try
             T0 = Dec * 0.2 + 1
-            ' Temp is the table index: 4 degree steps in the APC table, 2 in the modulation table.
-            t = (-40) + (Temp * If(APCMOD, 4, 2))
+            ' Entries step 4 degrees in the APC table and 2 in the modulation table.
+            t = (-40) + (index * If(APCMOD, 4, 2))
             If ComboBox1.SelectedIndex = 2 Then
                 If APCMOD Then
                     Return Format(Str(CalVOIVal(Dec, RCal0, t)), "fixed")
@@ -188,12 +188,12 @@ LOOP1:
         End Try
     End Sub
     Private Sub EQCAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQCAL.Click
-        Dim updatedmodel, warned() As Boolean
-        Dim sindex(), valuesa(), dct(), i, sele As Integer
-        Dim A, B, R, EE As Double
+        Dim clamped, warned() As Boolean
+        Dim sindex(), tempv(), datavalue(), i, sele As Integer
+        Dim A, B, C, EE As Double
         Dim D As Double
         Try
-            updatedmodel = False
+            clamped = False
             sele = values.SelectedIndices.Count
             ' Fill stays off until this CAL has calculated every value, so an early exit or a
             ' coefficient that is no number never leaves Fill writing old or zeroed values.
@@ -202,8 +202,8 @@ LOOP1:
             CALVAL.Items.Clear()
             If sele >= 1 Then
                 ReDim sindex(sele)
-                ReDim valuesa(sele)
-                ReDim dct(sele)
+                ReDim tempv(sele)
+                ReDim datavalue(sele)
                 ReDim warned(sele)
                 ' ReDim gives sele+1 slots and only 0 to sele-1 are used. calvalue(i) pairs with
                 ' values.SelectedIndices(i), which EQFILL_Click relies on when it writes.
@@ -212,7 +212,7 @@ LOOP1:
                     sindex(i) = values.SelectedIndices(i)
                     ' The temperature is -40 + 4 * index in the APC table and -40 + 2 * index in
                     ' the modulation table, so index 10 gives 0 or -20.
-                    valuesa(i) = If(APCMOD, 4, 2) * sindex(i) - 40
+                    tempv(i) = If(APCMOD, 4, 2) * sindex(i) - 40
                     warned(i) = False
                 Next
             Else
@@ -234,62 +234,62 @@ LOOP1:
                 EE = CDbl(EVAL.Text)
             End If
 
-            ' C is read as R for both the power and the polynomial forms.
+            ' C is read for both the power and the polynomial forms.
             If ComboBox2.SelectedIndex = 1 Then
-                R = CDbl(CVAL.Text)
+                C = CDbl(CVAL.Text)
             End If
             If ComboBox2.SelectedIndex >= 2 Then
-                R = CDbl(CVAL.Text)
+                C = CDbl(CVAL.Text)
             End If
             For i = 0 To sele - 1
 
                 Select Case ComboBox2.SelectedIndex
                     Case 0
-                        ' dct is Integer, so each Double result is rounded to the nearest whole
-                        ' number (ties to even) before clamping. Example: A=100, B=1.5 at -20
-                        ' gives 70.
-                        dct(i) = A + valuesa(i) * B
+                        ' datavalue is Integer, so each Double result is rounded to the nearest
+                        ' whole number (ties to even) before clamping. Example: A=100, B=1.5 at
+                        ' -20 gives 70.
+                        datavalue(i) = A + tempv(i) * B
                     Case 1
                         ' The exponent goes through CInt, so C=2.5 becomes 2. Example: A=10,
                         ' B=0.5, C=2 at -20 gives 10 + 0.5 * 400 = 210.
-                        dct(i) = A + B * (valuesa(i) ^ CInt(R))
+                        datavalue(i) = A + B * (tempv(i) ^ CInt(C))
                     Case 2
-                        dct(i) = A + valuesa(i) * B + valuesa(i) ^ 2 * R
+                        datavalue(i) = A + tempv(i) * B + tempv(i) ^ 2 * C
                     Case 3
-                        dct(i) = A + valuesa(i) * B + valuesa(i) ^ 2 * R + valuesa(i) ^ 3 * D
+                        datavalue(i) = A + tempv(i) * B + tempv(i) ^ 2 * C + tempv(i) ^ 3 * D
                     Case 4
-                        dct(i) = A + valuesa(i) * B + valuesa(i) ^ 2 * R + valuesa(i) ^ 3 * D + valuesa(i) ^ 4 * EE
+                        datavalue(i) = A + tempv(i) * B + tempv(i) ^ 2 * C + tempv(i) ^ 3 * D + tempv(i) ^ 4 * EE
                 End Select
                 ' Values are clamped to 0..255 so they fit in a Byte. Each clamped entry is
                 ' flagged and later highlighted.
-                If dct(i) > 255 Then
-                    dct(i) = 255
+                If datavalue(i) > 255 Then
+                    datavalue(i) = 255
                     warned(i) = True
                 End If
-                If dct(i) < 0 Then
-                    dct(i) = 0
+                If datavalue(i) < 0 Then
+                    datavalue(i) = 0
                     warned(i) = True
                 End If
-                calvalue(i) = dct(i)
+                calvalue(i) = datavalue(i)
             Next
             EQFILL.Enabled = True
             For i = 0 To sele - 1
                 Select Case ComboBox1.SelectedIndex 'which units to write
                     Case 0
-                        CALVAL.Items.Add(Str(valuesa(i)) & vbTab & Str(calvalue(i)) & vbTab & Hex(calvalue(i)) & "h")
+                        CALVAL.Items.Add(Str(tempv(i)) & vbTab & Str(calvalue(i)) & vbTab & Hex(calvalue(i)) & "h")
                     Case 1
-                        CALVAL.Items.Add(Str(valuesa(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(calvalue(i)))
+                        CALVAL.Items.Add(Str(tempv(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(calvalue(i)))
                     Case 2
-                        CALVAL.Items.Add(Str(valuesa(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(VOI(calvalue(i), sindex(i))) & "kOhms")
+                        CALVAL.Items.Add(Str(tempv(i)) & vbTab & Str(calvalue(i)) & vbTab & Str(VOI(calvalue(i), sindex(i))) & "kOhms")
                 End Select
                 If warned(i) Then
                     ' Highlighting only marks the clamped rows. The values themselves are already
                     ' in range.
                     CALVAL.SelectedIndices.Add(i)
-                    updatedmodel = True
+                    clamped = True
                 End If
             Next
-            If updatedmodel Then MsgBox("Highlighted values were forced within the range: 0 to 255")
+            If clamped Then MsgBox("Highlighted values were forced within the range: 0 to 255")
         Catch ex As Exception
             frmMain.HandleException(Me.Name, ex)
         End Try
@@ -322,31 +322,31 @@ LOOP1:
         Dim t As String
         Dim i, l As Integer
         Dim C As String
-        Dim delim As Boolean
+        Dim ok As Boolean
         Try
             t = CType(sender, TextBox).Text
             l = Len(t)
-            delim = False
+            ok = False
             Dim deci As Boolean = False
             For i = 1 To l
                 C = Mid(t, i, 1)
-                delim = IsNumeric(C)
+                ok = IsNumeric(C)
                 If C = "." And Not deci Then
-                    delim = True
+                    ok = True
                     deci = True
                 End If
                 If C = "-" And i = 1 Then
                     C = CType(sender, TextBox).Name
                     ' A negative C is refused only while the power function is selected.
                     If C = "CVAL" And ComboBox2.SelectedIndex = 1 Then
-                        delim = False
+                        ok = False
                         MsgBox("Negative Values Are Not Allowed in Power Functions")
                     Else
-                        delim = True
+                        ok = True
                     End If
 
                 End If
-                If Not delim Then CType(sender, TextBox).Text = ""
+                If Not ok Then CType(sender, TextBox).Text = ""
             Next
         Catch ex As Exception
             frmMain.HandleException(Me.Name, ex)

@@ -24,24 +24,24 @@ Public Class TempSetting
 
     End Sub
     Private Sub ReadValues()
-        Dim register, tries As Integer
+        Dim table, tries As Integer
         Dim regvalue(72) As Byte
         Try
             values.Items.Clear()
             'read all values
             If MODAPD Then
-                register = 2
+                table = 2
             Else
-                register = 3
+                table = 3
             End If
             Do
                 ' Write the page number to register 7Fh and repeat until the device reads it back,
                 ' so the following reads and writes at 80h and up reach the page chosen by MODAPD
                 ' (2 or 3). The loop gives up after ten tries.
                 tries += 1
-                If tries > 10 Then Throw New System.IO.IOException("Table " & register & " could not be selected: 7Fh did not read back.")
-                frmMain.Writebyte(RD22r2m1, &H7F, CByte(register))
-            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(register)
+                If tries > 10 Then Throw New System.IO.IOException("Table " & table & " could not be selected: 7Fh did not read back.")
+                frmMain.Writebyte(RD22r2m1, &H7F, CByte(table))
+            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(table)
             regvalue = frmMain.readpacket(RD22r2m1, &H80, 72)
 
             ' Entry i is at address 80h + i and stands for -40 + 2*i deg C, so the 72 entries
@@ -64,12 +64,12 @@ Public Class TempSetting
         End Try
     End Sub
 
-    Private Function ohms(ByRef Dec As Byte, ByRef Temp As Byte) As String
+    Private Function ohms(ByRef Dec As Byte, ByRef index As Byte) As String
         Dim rp, TR As Double
         Try
             rp = 1 + 0.2 * Dec
-            ' Temp is the table index, so TR is the temperature of that entry in deg C.
-            TR = (-40) + (Temp * 2)
+            ' TR is the temperature of that table entry in deg C.
+            TR = (-40) + (index * 2)
             If ComboBox1.SelectedIndex = 3 Then 'calculate total pin resitance
                 If MODAPD Then
                     ' Total pin resistance adds a fixed 18 to the calculated value when MODAPD is
@@ -144,10 +144,10 @@ Public Class TempSetting
     Private Sub EQCAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQCAL.Click
         Dim pos(), tempv(), datavalue(), cnt, index As Integer
         Dim errored() As Boolean
-        Dim t As Boolean
+        Dim clamped As Boolean
         Dim A, B, C As Double
         Try
-            t = False
+            clamped = False
             ' Fill stays off until this CAL has calculated every value, so an early exit or a
             ' coefficient that is no number never leaves Fill writing old or zeroed values.
             EQFILL.Enabled = False
@@ -224,11 +224,11 @@ Public Class TempSetting
 
                 If errored(i) Then
                     CALVAL.SelectedIndices.Add(i)
-                    t = True
+                    clamped = True
                 End If
             Next
             ' Report any clamped entries once, after the list is built.
-            If t Then MsgBox("Highlighted values were forced within the range: 0 to 255")
+            If clamped Then MsgBox("Highlighted values were forced within the range: 0 to 255")
         Catch ex As Exception
             frmMain.HandleException(Name, ex)
         End Try
@@ -292,18 +292,18 @@ Public Class TempSetting
     End Sub
 
     Private Sub EQFILL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQFILL.Click
-        Dim regvalue(8) As Byte, Port, samples, tries As Integer, buffer() As Byte
+        Dim regvalue(8) As Byte, table, samples, tries As Integer, buffer() As Byte
         Try
             If MODAPD Then
-                Port = 2
+                table = 2
             Else
-                Port = 3
+                table = 3
             End If
             Do
                 tries += 1
-                If tries > 10 Then Throw New System.IO.IOException("Table " & Port & " could not be selected: 7Fh did not read back.")
-                frmMain.Writebyte(RD22r2m1, &H7F, CByte(Port))
-            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(Port)
+                If tries > 10 Then Throw New System.IO.IOException("Table " & table & " could not be selected: 7Fh did not read back.")
+                frmMain.Writebyte(RD22r2m1, &H7F, CByte(table))
+            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(table)
             samples = values.SelectedIndices.Count
 
             'write selected data using packet write
@@ -355,18 +355,18 @@ Public Class TempSetting
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim tempvalue As Byte, regvalue(8) As Byte, Port, samples, tries As Integer, tempp() As Byte, i As Integer
+        Dim tempvalue As Byte, regvalue(8) As Byte, table, samples, tries As Integer, tempp() As Byte, i As Integer
         Try
             If MODAPD Then
-                Port = 2
+                table = 2
             Else
-                Port = 3
+                table = 3
             End If
             Do
                 tries += 1
-                If tries > 10 Then Throw New System.IO.IOException("Table " & Port & " could not be selected: 7Fh did not read back.")
-                frmMain.Writebyte(RD22r2m1, &H7F, CByte(Port))
-            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(Port)
+                If tries > 10 Then Throw New System.IO.IOException("Table " & table & " could not be selected: 7Fh did not read back.")
+                frmMain.Writebyte(RD22r2m1, &H7F, CByte(table))
+            Loop Until frmMain.Readbyte(RD22r2m1, &H7F) = CByte(table)
             samples = values.SelectedIndices.Count
             If samples = 0 Then MsgBox("No Memory Locations were Selected") : Exit Sub
             CALVAL.Items.Clear()

@@ -27,7 +27,7 @@ Public Class DS1863Setting
     End Sub
     Private Sub ReadValues()
         Dim i, tries As Integer
-        Dim temps() As Byte
+        Dim regvalue() As Byte
         Try
             values.Items.Clear()
             If APCMOD Then
@@ -48,34 +48,32 @@ LOOP1:
             If APCMOD Then
                 ' With APCMOD there are 36 entries in 4 degree steps: entry 0 is -40C at 80h, and
                 ' entry 35 is 100C at A3h.
-                ReDim temps(36)
-                temps = frmMain.readpacket(RD22r3, &H80, 36)
+                regvalue = frmMain.readpacket(RD22r3, &H80, 36)
                 i = 0
                 Do
                     Select Case ComboBox1.SelectedIndex
                         Case 0
-                            values.Items.Add("  " & Str(i * 4 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & Hex(temps(i)) & "h")
+                            values.Items.Add("  " & Str(i * 4 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & Hex(regvalue(i)) & "h")
                         Case 1
-                            values.Items.Add("  " & Str(i * 4 - 40) & "C" & vbTab & Str(&H80 + i) & vbTab & Str(temps(i)))
+                            values.Items.Add("  " & Str(i * 4 - 40) & "C" & vbTab & Str(&H80 + i) & vbTab & Str(regvalue(i)))
                         Case 2
-                            values.Items.Add("  " & Str(i * 4 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & VOI(temps(i), i))
+                            values.Items.Add("  " & Str(i * 4 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & VOI(regvalue(i), i))
                     End Select
                     i += 1
                 Loop Until i >= 36
             Else
                 ' Otherwise there are 72 entries in 2 degree steps: entry 0 is -40C at 80h, and
                 ' entry 71 is 102C at C7h.
-                ReDim temps(72)
-                temps = frmMain.readpacket(RD22r3, &H80, 72)
+                regvalue = frmMain.readpacket(RD22r3, &H80, 72)
                 i = 0
             Do
                 Select Case ComboBox1.SelectedIndex
                     Case 0
-                        values.Items.Add("  " & Str(i * 2 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & Hex(temps(i)) & "h")
+                        values.Items.Add("  " & Str(i * 2 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & Hex(regvalue(i)) & "h")
                     Case 1
-                        values.Items.Add("  " & Str(i * 2 - 40) & "C" & vbTab & Str(&H80 + i) & vbTab & Str(temps(i)))
+                        values.Items.Add("  " & Str(i * 2 - 40) & "C" & vbTab & Str(&H80 + i) & vbTab & Str(regvalue(i)))
                     Case 2
-                        values.Items.Add("  " & Str(i * 2 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & VOI(temps(i), i))
+                        values.Items.Add("  " & Str(i * 2 - 40) & "C" & vbTab & Hex(&H80 + i) & "h" & vbTab & VOI(regvalue(i), i))
                 End Select
                 i += 1
             Loop Until i >= 72
@@ -86,9 +84,7 @@ LOOP1:
     End Sub
     Private Function VOI(ByRef Dec As Byte, ByRef index As Byte) As String
         Dim t As Double
-        Dim T0 As Double
         Try
-            T0 = Dec * 0.2 + 1
             ' Entries step 4 degrees in the APC table and 2 in the modulation table.
             t = (-40) + (index * If(APCMOD, 4, 2))
             If ComboBox1.SelectedIndex = 2 Then
@@ -223,8 +219,6 @@ LOOP1:
                 CALVAL.Items.Add("No Input Values Provided")
                 Exit Sub
             End If
-            Dim currentselection As Integer
-            currentselection = ComboBox1.SelectedIndex
             A = CDbl(AVAL.Text)
             B = CDbl(BVAL.Text)
             If ComboBox2.SelectedIndex >= 3 Then
@@ -307,7 +301,7 @@ LOOP1:
                 TextBox1.MaxLength = 3
                 ' The hex text is parsed with an &h prefix, so "C8" becomes 200. Str adds a
                 ' leading space for positive numbers.
-                TextBox1.Text = Str((CInt("&h" & TextBox1.Text)))
+                TextBox1.Text = Str(CInt("&h" & TextBox1.Text))
                 Label6.Text = "(0 to 255)"
             End If
         Catch ex As Exception
@@ -354,17 +348,12 @@ LOOP1:
     End Sub
 
     Private Sub EQFILL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQFILL.Click
-        Dim syst(8) As Byte
         Dim i, sele, tries As Integer
-        Dim indexer() As Byte
-        Dim packetlength As Integer
         Try
             If APCMOD Then
                 i = 5
-                packetlength = 36
             Else
                 i = 4
-                packetlength = 72
             End If
 LOOP1:
             frmMain.Writebyte(RD22r3, &H7F, CByte(i))
@@ -385,12 +374,10 @@ LOOP1:
             ' DoEvents lets the wait message paint before the blocking bus writes start.
             System.Windows.Forms.Application.DoEvents()
 
-            ReDim indexer(sele)
             For i = 0 To sele - 1
                 ' The entry address is 128 plus the list index, so index 5 goes to 85h. The
                 ' largest index, 71, gives 199, which fits in a Byte.
-                indexer(i) = 128 + values.SelectedIndices(i)
-                frmMain.Writebyte(RD22r3, indexer(i), (calvalue(i)))
+                frmMain.Writebyte(RD22r3, 128 + values.SelectedIndices(i), calvalue(i))
             Next
             ' The table is read back from the device, so the list shows what was actually stored.
             ReadValues()
@@ -410,15 +397,11 @@ LOOP1:
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim fillval As Byte
         Dim i, sele, tries As Integer
-        Dim indexer() As Byte
-        Dim packetlength As Integer
         Try
             If APCMOD Then
                 i = 5
-                packetlength = 36
             Else
                 i = 4
-                packetlength = 72
             End If
 LOOP1:
             frmMain.Writebyte(RD22r3, &H7F, CByte(i))
@@ -446,10 +429,8 @@ LOOP1:
                 fillval = CByte("&h" & TextBox1.Text)
             End If
 
-            ReDim indexer(sele)
             For i = 0 To sele - 1
-                indexer(i) = 128 + values.SelectedIndices(i)
-                frmMain.Writebyte(RD22r3, indexer(i), fillval)
+                frmMain.Writebyte(RD22r3, 128 + values.SelectedIndices(i), fillval)
             Next
             ReadValues()
             CALVAL.Items.Clear()

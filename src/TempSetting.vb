@@ -25,7 +25,7 @@ Public Class TempSetting
     End Sub
     Private Sub ReadValues()
         Dim table, tries As Integer
-        Dim regvalue(72) As Byte
+        Dim regvalue() As Byte
         Try
             values.Items.Clear()
             'read all values
@@ -142,7 +142,7 @@ Public Class TempSetting
     End Sub
     
     Private Sub EQCAL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQCAL.Click
-        Dim pos(), tempv(), datavalue(), cnt, index As Integer
+        Dim pos(), tempv(), datavalue(), cnt As Integer
         Dim errored() As Boolean
         Dim clamped As Boolean
         Dim A, B, C As Double
@@ -172,7 +172,6 @@ Public Class TempSetting
                 CALVAL.Items.Add("No Input Values Provided")
                 Exit Sub
             End If
-            index = ComboBox1.SelectedIndex
             'calculate the values
             A = AVAL.Text
             B = BVAL.Text
@@ -258,10 +257,10 @@ Public Class TempSetting
     End Sub
 
     Private Sub VAL_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CVAL.TextChanged, BVAL.TextChanged, AVAL.TextChanged
-        Dim curtext, sto As String, cnt, txtlen As Integer, ok, chk, found As Boolean
+        Dim curtext, sto As String, cnt, txtlen As Integer, ok, found As Boolean
         Try
-            curtext = (CType(sender, TextBox).Text) : txtlen = Len(curtext) : ok = False
-            chk = True : found = False
+            curtext = CType(sender, TextBox).Text : txtlen = Len(curtext) : ok = False
+            found = False
             ' A character that is not a digit, not the first ".", and not a leading "-" clears the
             ' whole box. Clearing raises this handler again with empty text, which passes.
             For cnt = 1 To txtlen
@@ -292,7 +291,7 @@ Public Class TempSetting
     End Sub
 
     Private Sub EQFILL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EQFILL.Click
-        Dim regvalue(8) As Byte, table, samples, tries As Integer, buffer() As Byte
+        Dim regvalue(8) As Byte, table, samples, tries As Integer
         Try
             If MODAPD Then
                 table = 2
@@ -318,25 +317,21 @@ Public Class TempSetting
             End If
             If samples = 72 Then
                 'perform a packet write
-                ReDim buffer(1)
                 CALVAL.Items.Clear()
                 ' Nine packets of 8 bytes cover all 72 entries, starting at 80h, 88h and so on up
                 ' to C0h. calvalue must hold 72 values in list order, which EQCAL gives when every
                 ' entry is selected.
                 For i = 0 To 8
-                    buffer(0) = 128 + i * 8
                     For k = 0 To 7
                         regvalue(k) = calvalue(k + i * 8)
                     Next k
-                    frmMain.WritePacket(RD22r2m1, buffer(0), regvalue)
+                    frmMain.WritePacket(RD22r2m1, 128 + i * 8, regvalue)
                 Next i
             Else
-                ReDim buffer(samples)
                 For i = 0 To samples - 1
-                    buffer(i) = 128 + values.SelectedIndices(i)
                     ' calvalue(i) was computed by EQCAL for SelectedIndices(i), so the selection
                     ' must be the same as when CAL was pressed.
-                    frmMain.Writebyte(RD22r2m1, buffer(i), calvalue(i))
+                    frmMain.Writebyte(RD22r2m1, 128 + values.SelectedIndices(i), calvalue(i))
                 Next i
             End If
             ReadValues()
@@ -355,7 +350,7 @@ Public Class TempSetting
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim tempvalue As Byte, regvalue(8) As Byte, table, samples, tries As Integer, tempp() As Byte, i As Integer
+        Dim tempvalue As Byte, regvalue(8) As Byte, table, samples, tries As Integer, i As Integer
         Try
             If MODAPD Then
                 table = 2
@@ -387,18 +382,14 @@ Public Class TempSetting
             Next i
             If samples = 72 Then
                 'perform a packet write
-                ReDim tempp(1)
                 CALVAL.Items.Clear()
                 For i = 0 To 8
-                    tempp(0) = 128 + i * 8
-                    frmMain.WritePacket(RD22r2m1, tempp(0), regvalue)
+                    frmMain.WritePacket(RD22r2m1, 128 + i * 8, regvalue)
                 Next i
             Else
                 'do direct memory write for each value
-                ReDim tempp(samples)
                 For i = 0 To samples - 1
-                    tempp(i) = 128 + values.SelectedIndices(i)
-                    frmMain.Writebyte(RD22r2m1, tempp(i), tempvalue)
+                    frmMain.Writebyte(RD22r2m1, 128 + values.SelectedIndices(i), tempvalue)
                 Next i
             End If
             ReadValues()

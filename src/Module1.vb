@@ -117,23 +117,20 @@ Module Module1
     ''' </summary>
     Function MonToDec(ByRef Upper As Byte, ByRef Lower As Byte) As Double
         Dim BinVal(15) As Integer
-        Dim BinUpper(7), BinLower(7) As Integer
-        Dim TmValue As Integer
-        Dim arg As Integer
-        TmValue = Upper
+        Dim BinUpper(), BinLower() As Integer
+        Dim bit As Integer
         ' A Byte never exceeds 255, so dectobinary returns an eight-element array here and indices
         ' 0 to 7 are valid.
-        BinUpper = dectobinary(TmValue)
-        TmValue = Lower
-        BinLower = dectobinary(TmValue)
-        For arg = 4 To 7
-            BinVal(arg) = BinLower(arg)
+        BinUpper = dectobinary(Upper)
+        BinLower = dectobinary(Lower)
+        For bit = 4 To 7
+            BinVal(bit) = BinLower(bit)
         Next
-        For arg = 8 To 15
-            BinVal(arg) = BinUpper(arg - 8)
+        For bit = 8 To 15
+            BinVal(bit) = BinUpper(bit - 8)
         Next
-        For arg = 0 To 3
-            BinVal(arg) = 0
+        For bit = 0 To 3
+            BinVal(bit) = 0
         Next
         MonToDec = binarytodec(BinVal)
     End Function
@@ -143,18 +140,15 @@ Module Module1
     ''' </summary>
     Function MonToDec2(ByRef Upper As Byte, ByRef Lower As Byte) As Double
         Dim BinVal(15) As Integer
-        Dim BinUpper(7), BinLower(7) As Integer
-        Dim TmValue As Integer
-        Dim arg As Integer
-        TmValue = Upper
-        BinUpper = dectobinary(TmValue)
-        TmValue = Lower
-        BinLower = dectobinary(TmValue)
-        For arg = 1 To 7
-            BinVal(arg) = BinLower(arg)
+        Dim BinUpper(), BinLower() As Integer
+        Dim bit As Integer
+        BinUpper = dectobinary(Upper)
+        BinLower = dectobinary(Lower)
+        For bit = 1 To 7
+            BinVal(bit) = BinLower(bit)
         Next
-        For arg = 8 To 15
-            BinVal(arg) = BinUpper(arg - 8)
+        For bit = 8 To 15
+            BinVal(bit) = BinUpper(bit - 8)
         Next
         BinVal(0) = 0
         MonToDec2 = binarytodec(BinVal)
@@ -174,34 +168,34 @@ Module Module1
     ''' Returns bits with the least significant bit at index 0. Negative input gives all zeros.
     ''' </summary>
     Function dectobinary(ByRef DecValue As Integer) As Integer()
-        Dim binvalue(15) As Double
+        Dim powers(15) As Double
         Dim a As Integer
-        Dim j As Double
-        Dim dibiy(15) As Integer
-        Dim maxvalue As Integer
-        j = DecValue
-        For a = LBound(binvalue) To UBound(binvalue)
-            binvalue(a) = 2 ^ a
+        Dim remaining As Double
+        Dim bits(15) As Integer
+        Dim topbit As Integer
+        remaining = DecValue
+        For a = LBound(powers) To UBound(powers)
+            powers(a) = 2 ^ a
         Next
-        For a = LBound(binvalue) To UBound(binvalue)
-            If DecValue >= binvalue(a) Then maxvalue = a
+        For a = LBound(powers) To UBound(powers)
+            If DecValue >= powers(a) Then topbit = a
         Next
         ' The array has 8 elements for values below 256 and 16 otherwise, so callers that index
         ' past 7 need a value of at least 256.
-        If maxvalue < 8 Then
-            ReDim dibiy(7)
+        If topbit < 8 Then
+            ReDim bits(7)
         Else
-            ReDim dibiy(15)
+            ReDim bits(15)
         End If
-        For a = maxvalue To LBound(dibiy) Step -1
-            If j = binvalue(a) Or j > binvalue(a) Then
-                dibiy(a) = 1
+        For a = topbit To LBound(bits) Step -1
+            If remaining = powers(a) Or remaining > powers(a) Then
+                bits(a) = 1
             Else
-                dibiy(a) = 0
+                bits(a) = 0
             End If
-            If dibiy(a) = 1 Then j = j - binvalue(a)
+            If bits(a) = 1 Then remaining = remaining - powers(a)
         Next
-        dectobinary = dibiy
+        dectobinary = bits
     End Function
     ''' <summary>
     ''' Keeps only the two lowest bits, giving 0 to 3. For example, {1,1,...} gives 3. Value needs
@@ -214,17 +208,17 @@ Module Module1
         CutTo2 = binarytodec(tmpvalue)
     End Function
     ''' <summary>
-    ''' Returns BM unchanged only if every character is a digit or A-F in either case. Otherwise it
-    ''' returns "00", which also happens for an empty BM because the loop never runs.
+    ''' Returns digits unchanged only if every character is a digit or A-F in either case. Otherwise
+    ''' it returns "00", which also happens for an empty string because the loop never runs.
     ''' </summary>
-    Function checkvalue(ByRef BM As String) As String
+    Function checkvalue(ByRef digits As String) As String
         Dim h As Integer
-        Dim res As String
+        Dim character As String
         Dim result As Boolean
-        For h = 1 To Len(BM)
-            res = Mid(BM, h, 1)
-            result = IsNumeric(res)
-            Select Case res
+        For h = 1 To Len(digits)
+            character = Mid(digits, h, 1)
+            result = IsNumeric(character)
+            Select Case character
                 Case "A"
                     result = True
                 Case "B"
@@ -258,14 +252,14 @@ Module Module1
         If Not result Then
             checkvalue = "00"
         Else
-            checkvalue = BM
+            checkvalue = digits
         End If
     End Function
     ''' <summary>
     ''' Rconst needs at least seven elements, indices 0 to 6. RCal0 and RCal1 hold eight.
     ''' </summary>
     Function CalRVal(ByRef Pos As Byte, ByRef Rconst() As Double, ByRef Ctemp As Double) As Double
-        Dim r11, r12, R20, R21, REquv As Double
+        Dim R11, r12, R20, R21, REquv As Double
         R11 = 4.5680475
         R21 = Rconst(3) + Rconst(4)
         ' Both resistances use a quadratic correction around 25 degrees, so at Ctemp = 25 they
@@ -281,7 +275,7 @@ Module Module1
     ''' Same formula as CalRVal. If one changes, the two results stop matching.
     ''' </summary>
     Function CalVOIVal(ByRef Pos As Byte, ByRef Rconst() As Double, ByRef Ctemp As Double) As Double
-        Dim r11, r12, R20, R21, REquv As Double
+        Dim R11, r12, R20, R21, REquv As Double
         R11 = 4.5680475
         R21 = Rconst(3) + Rconst(4)
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Module1's rules that the jobs rest on.
+''' Module1's conversions, hex check and resistance formula.
 ''' </summary>
 Public Class Module1Tests
     <Fact>

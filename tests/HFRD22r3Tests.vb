@@ -96,8 +96,8 @@ Public Class HFRD22r3Tests
                 Assert.Equal({1}, Dialog.CALVAL.SelectedIndices.Cast(Of Integer)())
                 Dialog.EQFILL.PerformClick()
                 Assert.Equal("   0C" & vbTab & "8Ah" & vbTab & "14h", Dialog.values.Items(10))
-                Main.Writebyte(&HA2, &H7F, 5)
-                Assert.Equal(CByte(&HFF), Main.Readbyte(&HA2, &HA3))
+                Main.Writebyte(RD22r3, &H7F, 5)
+                Assert.Equal(CByte(&HFF), Main.Readbyte(RD22r3, &HA3))
                 ' Single value in decimal, then in hex, to every entry.
                 Dialog.Button1.PerformClick()
                 Dialog.RadioButton2.Checked = True
@@ -109,8 +109,8 @@ Public Class HFRD22r3Tests
                 Dialog.TextBox1.Text = "5A"
                 Dialog.Button3.PerformClick()
                 Dialog.Button2.PerformClick()
-                Main.Writebyte(&HA2, &H7F, 5)
-                Assert.Equal(Enumerable.Repeat(CByte(&H5A), 36), Main.readpacket(&HA2, &H80, 36))
+                Main.Writebyte(RD22r3, &H7F, 5)
+                Assert.Equal(Enumerable.Repeat(CByte(&H5A), 36), Main.readpacket(RD22r3, &H80, 36))
                 Dialog.Close()
                 Assert.True(Main.UpdateT.Enabled)
             End Sub)
@@ -140,8 +140,8 @@ Public Class HFRD22r3Tests
                 Dialog.EQCAL.PerformClick()
                 Assert.Equal({"-20" & vbTab & " 0", " 20" & vbTab & " 117"}, Dialog.CALVAL.Items.Cast(Of String)().Select(Function(x) x.Substring(0, x.LastIndexOf(vbTab))))
                 Dialog.EQFILL.PerformClick()
-                Main.Writebyte(&HA2, &H7F, 4)
-                Dim entries() As Byte = Main.readpacket(&HA2, &H8A, 21)
+                Main.Writebyte(RD22r3, &H7F, 4)
+                Dim entries() As Byte = Main.readpacket(RD22r3, &H8A, 21)
                 Assert.Equal(New Byte() {0, 0, 117}, {entries(0), entries(1), entries(20)})
             End Sub)
         Assert.All(Messages, Sub(m) Assert.Contains("forced within the range", m))
